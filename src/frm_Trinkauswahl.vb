@@ -45,7 +45,7 @@ Public Class frm_Trinkauswahl
     ''' Every key press lands here. While the letter row is showing, A to D pick a player and any
     ''' other key does nothing. Once a result is shown, the next key of any kind closes the form.
     ''' </summary>
-    Private Sub frm_Trinkauswahl_PreviewKeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PreviewKeyEventArgs) Handles Me.PreviewKeyDown
+    Private Sub frm_Trinkauswahl_PreviewKeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles Me.PreviewKeyDown
         If Auswahl.Visible = False Then
             Me.Close()
         ElseIf Strafe = False Then

@@ -1,0 +1,3 @@
+Public Class intro
+
+End Class
