@@ -513,7 +513,7 @@ Public Class frm_Main
         ' instead of frm_Main. If several are open, the one focused last here keeps focus. The
         ' quit prompt (Tag 2) is not refocused.
         If frm_Hinweis2.Tag = 1 Then
-            frm_Hinweis2.Focus()
+            frm_Hinweis2.Activate()
         End If
         If frm_Trinkauswahl.Tag = 1 Then
             frm_Trinkauswahl.Focus()
