@@ -62,6 +62,118 @@ Public Class BrettTests
         Assert.Same(Spieler, Spielerin())
     End Sub
 
+    <Fact>
+    Public Sub Pause_KostetAlle4SekundenEinenPunktBisEnter()
+        Dim Brett As frm_Main = Hilfen.Brett(2)
+        Brett.AktuellerSpielerPunkte.Text = "20"
+        Taste(Brett, Keys.Pause)
+        Assert.True(Brett.Klo.Enabled)
+        Assert.Equal(Brett.AktuellerSpielerName & " macht eine Pause ohne WC-Item. -1 Punkt alle 4 Sekunden.", Formulare.frm_Hinweis2.Hinweistext.Text)
+        Tick(Brett.Klo)
+        Tick(Brett.Klo)
+        Assert.Equal("18", Brett.AktuellerSpielerPunkte.Text)
+
+        Taste(Formulare.frm_Hinweis2, Keys.Enter)
+        Tick(Brett.Klo)
+        Assert.False(Brett.Klo.Enabled)
+        Assert.Equal("17", Brett.AktuellerSpielerPunkte.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Escape_FragtNach_EnterSpieltWeiter()
+        Dim Brett As frm_Main = Hilfen.Brett(2)
+        Taste(Brett, Keys.Escape)
+        Dim Hinweis As frm_Hinweis2 = Formulare.frm_Hinweis2
+        Assert.Equal("Wirklich beenden? Bitte mit 'j' bestätigen ", Hinweis.Hinweistext.Text)
+        Assert.Equal(2, Hinweis.Tag)
+        Assert.False(Brett.WuerfelBox.Visible)
+
+        Taste(Hinweis, Keys.Enter)
+        Assert.True(Hinweis.IsDisposed)
+        Assert.True(Brett.WuerfelBox.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub J_BeendetNurNachDerFrage_EinGewoehnlicherHinweisBleibt()
+        Spielstart(2)
+        Dim Hinweis As frm_Hinweis2 = Formulare.frm_Hinweis2
+        Taste(Hinweis, Keys.J)
+        Assert.True(Hinweis.Visible)
+        Assert.Equal(1, Hinweis.Tag)
+    End Sub
+
+    <Fact>
+    Public Sub Belohnung_DerErsteUeber150UndDerErsteUeber300BekommenEinenJoker()
+        Dim Brett As frm_Main = Hilfen.Brett(2)
+        Brett.Player2Punkte.Text = "150"
+        Tick(Brett.Belohnung)
+        Assert.Equal(8, CInt(Brett.Player2Item2.Tag))
+        Assert.Equal("Spieler2 wird belohnt und bekommt einen Joker!", Formulare.frm_Hinweis2.Hinweistext.Text)
+        Taste(Formulare.frm_Hinweis2, Keys.Enter)
+
+        Brett.Player1Punkte.Text = "200"
+        Tick(Brett.Belohnung)
+        Assert.Equal(0, CInt(Brett.Player1Item2.Tag))
+
+        Brett.Player1Punkte.Text = "300"
+        Tick(Brett.Belohnung)
+        Assert.Equal(8, CInt(Brett.Player1Item2.Tag))
+        Assert.True(Brett.Belohnung200 And Brett.Belohnung300)
+    End Sub
+
+    <Fact>
+    Public Sub Punktebalken_FolgtDenPunktenMalFaktor_BisZumEnde_UndPulsiert()
+        Dim Brett As frm_Main = Hilfen.Brett(2)
+        Brett.Faktor = 2
+        Brett.Player1Punkte.Text = "100"
+        Assert.Equal(200, Brett.Player1Fortschritt.Width)
+        Brett.Player2Punkte.Text = "176"
+        Assert.Equal(350, Brett.Player2Fortschritt.Width)
+
+        Tick(Brett.AnimationFarbwechsel)
+        Tick(Brett.AnimationFarbwechsel)
+        Assert.Equal(56, CInt(Brett.Player1Fortschritt.BackColor.A))
+    End Sub
+
+    <Fact>
+    Public Sub Leicht_WuerfeltDreiUndVierSowieDieVorherigeZahlMeistNeu()
+        Dim Brett As frm_Main = Hilfen.Brett(2)
+        VorherigeWurfzahl = 6
+        Dim Mitte As Integer = 0
+        Dim Gleich As Integer = 0
+        For i As Integer = 1 To 3000
+            WurfzahlFestlegen()
+            Leicht()
+            If Brett.WurfZahl = 3 Or Brett.WurfZahl = 4 Then Mitte += 1
+            If Brett.WurfZahl = 6 Then Gleich += 1
+        Next
+        Assert.InRange(Mitte, 0, 600)
+        Assert.InRange(Gleich, 0, 300)
+    End Sub
+
+    <Fact>
+    Public Sub Fairness_VielePunkteUndGetraenkeWuerfelnDieMitteNeu()
+        Dim Brett As frm_Main = Hilfen.Brett(2)
+        Dim Mitte As Integer = 0
+        For i As Integer = 1 To 3000
+            WurfzahlFestlegen()
+            Fairness()
+            If Brett.WurfZahl >= 2 And Brett.WurfZahl <= 5 Then Mitte += 1
+        Next
+        Assert.InRange(Mitte, 1600, 2400)
+
+        Brett.AktuellerSpielerPunkte.Text = "300"
+        Brett.AktuellerSpielerKurze.Text = "10"
+        SpielernamenZuweisen()
+        Mitte = 0
+        For i As Integer = 1 To 3000
+            WurfzahlFestlegen()
+            Fairness()
+            If Brett.WurfZahl >= 2 And Brett.WurfZahl <= 5 Then Mitte += 1
+        Next
+        Assert.InRange(Mitte, 0, 900)
+    End Sub
+
     Private Function Spielerin() As Media.SoundPlayer
         Dim Audio As Object = WindowsApplication2.My.MyProject.Computer.Audio
         Return Audio.GetType().GetField("Spieler", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(Audio)
