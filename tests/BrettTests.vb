@@ -154,25 +154,26 @@ Public Class BrettTests
     <Fact>
     Public Sub Fairness_VielePunkteUndGetraenkeWuerfelnDieMitteNeu()
         Dim Brett As frm_Main = Hilfen.Brett(2)
+        Assert.InRange(MitteNachFairness(Brett), 1600, 2400)
+
+        Brett.AktuellerSpielerPunkte.Text = "300"
+        Brett.AktuellerSpielerKurze.Text = "10"
+        SpielernamenZuweisen()
+        Assert.InRange(MitteNachFairness(Brett), 0, 900)
+    End Sub
+
+    ''' <summary>
+    ''' How many of 3000 rolls show 2 to 5 after Fairness has shaped them.
+    ''' </summary>
+    Private Function MitteNachFairness(ByVal Brett As frm_Main) As Integer
         Dim Mitte As Integer = 0
         For i As Integer = 1 To 3000
             WurfzahlFestlegen()
             Fairness()
             If Brett.WurfZahl >= 2 And Brett.WurfZahl <= 5 Then Mitte += 1
         Next
-        Assert.InRange(Mitte, 1600, 2400)
-
-        Brett.AktuellerSpielerPunkte.Text = "300"
-        Brett.AktuellerSpielerKurze.Text = "10"
-        SpielernamenZuweisen()
-        Mitte = 0
-        For i As Integer = 1 To 3000
-            WurfzahlFestlegen()
-            Fairness()
-            If Brett.WurfZahl >= 2 And Brett.WurfZahl <= 5 Then Mitte += 1
-        Next
-        Assert.InRange(Mitte, 0, 900)
-    End Sub
+        Return Mitte
+    End Function
 
     Private Function Spielerin() As Media.SoundPlayer
         Dim Audio As Object = WindowsApplication2.My.MyProject.Computer.Audio
