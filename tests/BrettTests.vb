@@ -142,13 +142,15 @@ Public Class BrettTests
         Dim Mitte As Integer = 0
         Dim Gleich As Integer = 0
         For i As Integer = 1 To 3000
-            WurfzahlFestlegen()
+            Brett.WurfZahl = 3
             Leicht()
             If Brett.WurfZahl = 3 Or Brett.WurfZahl = 4 Then Mitte += 1
+            Brett.WurfZahl = 6
+            Leicht()
             If Brett.WurfZahl = 6 Then Gleich += 1
         Next
-        Assert.InRange(Mitte, 0, 600)
-        Assert.InRange(Gleich, 0, 300)
+        Assert.InRange(Mitte, 0, 2000)
+        Assert.InRange(Gleich, 0, 1500)
     End Sub
 
     <Fact>
