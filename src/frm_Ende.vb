@@ -94,10 +94,10 @@ Public Class frm_Ende
     End Sub
 
     Private Sub Label5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label5.Click
-        System.Diagnostics.Process.Start("http://trinkspiel.example")
+        Process.Start("http://trinkspiel.example")
     End Sub
 
     Private Sub Label6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label6.Click
-        System.Diagnostics.Process.Start("http://trinkspiel.example/programm/feedback/")
+        Process.Start("http://trinkspiel.example/programm/feedback/")
     End Sub
 End Class

@@ -159,4 +159,18 @@ Public Class StartTests
         Assert.True(Info.IsDisposed)
     End Sub
 
+    <Fact>
+    Public Sub Webseite_GibtDieAdresseAnDenBrowserWeiter()
+        Dim Browser As String = IO.Path.GetTempFileName()
+        Dim Empfangen As String = Browser & ".adresse"
+        IO.File.WriteAllText(Browser, "echo ""$1"" > " & Empfangen & vbLf)
+        Environment.SetEnvironmentVariable("BROWSER", "sh " & Browser)
+        Klick(Startbild().Label5)
+        For i As Integer = 1 To 100
+            If IO.File.Exists(Empfangen) AndAlso IO.File.ReadAllText(Empfangen) <> "" Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Assert.Equal("http://spieleseite.example/" & vbLf, IO.File.ReadAllText(Empfangen))
+    End Sub
+
 End Class
