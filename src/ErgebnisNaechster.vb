@@ -1,6 +1,7 @@
 Public Class ErgebnisNaechster
 
     Public bierjanein As Boolean = False
+    Private Stoppuhr As New System.Diagnostics.Stopwatch
 
     Private Sub ErgebnisNaechster_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Me.Tag = 0
@@ -31,6 +32,7 @@ Public Class ErgebnisNaechster
                         Bestzeit.Text = ""
                     End If
                 ElseIf Zeitmessung.Enabled = False And Zeit.Text = "0.00" Then
+                    Stoppuhr.Reset()
                     Zeitmessung.Enabled = True
                 ElseIf Zeitmessung.Enabled = True Then
                     Zeitmessung.Enabled = False
@@ -65,9 +67,12 @@ Public Class ErgebnisNaechster
     End Sub
 
     Private Sub Zeitmessung_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Zeitmessung.Tick
-        ' Counts only once the form is fully widened. Each 10 ms tick adds 0.01 s, so the shown
-        ' time holds only if ticks arrive on schedule.
-        If Me.Width >= 625 Then Zeit.Text = Math.Round(CDbl(Zeit.Text) + 0.01, 2)
+        ' Counts only once the form is fully widened. The ticks only show the time the stopwatch
+        ' measures, since they do not arrive every 10 ms.
+        If Me.Width >= 625 Then
+            Stoppuhr.Start()
+            Zeit.Text = Math.Round(Stoppuhr.Elapsed.TotalSeconds, 2)
+        End If
     End Sub
 
 End Class

@@ -12,18 +12,19 @@ Public Class ErgebnisTests
     End Function
 
     ''' <summary>
-    ''' Space as the player presses it: widen (until the form is wide), start, count Hundertstel, stop.
+    ''' Space as the player presses it: widen (until the form is wide), start, let Millisekunden pass
+    ''' between two ticks of the clock, stop.
     ''' </summary>
-    Private Sub Zeitmessung(ByVal Ergebnis As ErgebnisNaechster, ByVal Hundertstel As Integer)
+    Private Sub Zeitmessung(ByVal Ergebnis As ErgebnisNaechster, ByVal Millisekunden As Integer)
         Taste(Ergebnis, Keys.Space)
         Do While Ergebnis.Erweitern.Enabled
             Tick(Ergebnis.Erweitern)
         Loop
         Taste(Ergebnis, Keys.Space)
         Assert.True(Ergebnis.Zeitmessung.Enabled)
-        For i As Integer = 1 To Hundertstel
-            Tick(Ergebnis.Zeitmessung)
-        Next
+        Tick(Ergebnis.Zeitmessung)
+        Threading.Thread.Sleep(Millisekunden)
+        Tick(Ergebnis.Zeitmessung)
         Taste(Ergebnis, Keys.Space)
         Assert.False(Ergebnis.Zeitmessung.Enabled)
     End Sub
@@ -36,25 +37,26 @@ Public Class ErgebnisTests
         Assert.True(Ergebnis.bierjanein)
         Assert.True(Ergebnis.Label4.Visible)
 
-        Zeitmessung(Ergebnis, 250)
+        Zeitmessung(Ergebnis, 500)
         Assert.True(Ergebnis.Width > 625)
         Assert.Equal("", Ergebnis.Bestzeit.Text)
-        Assert.Equal(2.5, CDbl(Ergebnis.Zeit.Text))
+        Dim Gemessen As String = Ergebnis.Zeit.Text
+        Assert.InRange(CDbl(Gemessen), 0.5, 1.5)
         Taste(Ergebnis, Keys.Space)
         Assert.True(Ergebnis.IsDisposed)
-        Assert.Equal(2.5, CDbl(Zeit.Text))
+        Assert.Equal(Gemessen, Zeit.Text)
     End Sub
 
     <Fact>
     Public Sub Bier_EineLangsamereZeitBleibtUnbeachtet_DieBestzeitWirdGezeigt()
         Dim Brett As frm_Main = Hilfen.Brett(2)
         Dim Zeit As Label = Brett.AktuelleSpielerZeit
-        Zeit.Text = "2"
+        Zeit.Text = CStr(0.1)
         Dim Ergebnis As ErgebnisNaechster = Bierergebnis(Brett)
         Zeitmessung(Ergebnis, 300)
-        Assert.Equal("Bestzeit: 2 Sek.", Ergebnis.Bestzeit.Text)
+        Assert.Equal("Bestzeit: " & CStr(0.1) & " Sek.", Ergebnis.Bestzeit.Text)
         Taste(Ergebnis, Keys.Enter)
-        Assert.Equal("2", Zeit.Text)
+        Assert.Equal(CStr(0.1), Zeit.Text)
     End Sub
 
     <Fact>
