@@ -59,19 +59,19 @@ Public Class frm_info
     End Sub
 
     ''' <summary>
-    ''' Every panel is 714 wide, so Auswahl's width centres each one across the form. For example, a
+    ''' Every panel is 714 x 725, so Auswahl's size centres each one on the form. For example, a
     ''' form width of 1189 gives (1189 - 714) / 2 = 237.5, which is stored as 238.
     ''' </summary>
     Private Sub frm_info_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Auswahl.Left = (Me.Width - Auswahl.Width) / 2
         Me.Auswahl.Top = (Me.Height - Auswahl.Height) / 2
         Me.Items.Left = (Me.Width - Auswahl.Width) / 2
-        Me.Items.Top = (Me.Height - Auswahl.Width) / 2
+        Me.Items.Top = (Me.Height - Auswahl.Height) / 2
         Me.Bedienung.Left = (Me.Width - Auswahl.Width) / 2
-        Me.Bedienung.Top = (Me.Height - Auswahl.Width) / 2
+        Me.Bedienung.Top = (Me.Height - Auswahl.Height) / 2
         Me.Spielweise.Left = (Me.Width - Auswahl.Width) / 2
-        Me.Spielweise.Top = (Me.Height - Auswahl.Width) / 2
+        Me.Spielweise.Top = (Me.Height - Auswahl.Height) / 2
         Me.Regeln.Left = (Me.Width - Auswahl.Width) / 2
-        Me.Regeln.Top = (Me.Height - Auswahl.Width) / 2
+        Me.Regeln.Top = (Me.Height - Auswahl.Height) / 2
     End Sub
 End Class

@@ -139,6 +139,9 @@ Public Class StartTests
         Dim Info As frm_info = Formulare.frm_info
         Assert.True(Info.Visible)
         Assert.True(Info.Auswahl.Visible)
+        For Each Seite As GroupBox In {Info.Items, Info.Spielweise, Info.Bedienung, Info.Regeln}
+            Assert.Equal(Info.Auswahl.Location, Seite.Location)
+        Next
 
         Taste(Info, Keys.I)
         Assert.True(Info.Items.Visible)
