@@ -364,9 +364,7 @@ Module WuerfelFunktionen
                             gewonnenePunkte = 5
                         End If
 
-                    ' This range covers every t while the score is below 1085, since round(1085 /
-                    ' 70) is 16.
-                    Case 4 To 19
+                    Case Is >= 4
                         ErgebnisNaechster.Aktionstext.Text = frm_Main.AktuellerSpielerName & " hat 10 Punkte gewonnen."
                         ErgebnisNaechster.bild.Image = My.Resources.Fragezeichen
                         gewonnenePunkte = 10

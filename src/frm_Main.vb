@@ -197,7 +197,7 @@ Public Class frm_Main
                     ElseIf TempP = 6 Then
                         'Krone verkaufen
                         Abspielen("item.wav")
-                        frm_Hinweis2.Hinweistext.Text = AktuellerSpielerName & " hat seine Krone für 20 Punkte verkauft"
+                        frm_Hinweis2.Hinweistext.Text = AktuellerSpielerName & " hat seine Krone für 25 Punkte verkauft"
                         frm_Hinweis2.Hinweisbild.Image = My.Resources.kroneschwarz
                         frm_Hinweis2.Hinweistext2.Text = "(zum fortfahren Enteraste drücken)"
                         AktuellerSpielerPunkte.text = Int(AktuellerSpielerPunkte.text) + 25
@@ -331,7 +331,7 @@ Public Class frm_Main
                     ElseIf TempP2 = 6 Then
                         'Krone verkaufen
                         Abspielen("item.wav")
-                        frm_Hinweis2.Hinweistext.Text = AktuellerSpielerName & " hat seine Krone für 20 Punkte verkauft"
+                        frm_Hinweis2.Hinweistext.Text = AktuellerSpielerName & " hat seine Krone für 25 Punkte verkauft"
                         frm_Hinweis2.Hinweisbild.Image = My.Resources.kroneschwarz
                         frm_Hinweis2.Hinweistext2.Text = "(zum fortfahren Enteraste drücken)"
                         AktuellerSpielerPunkte.text = Int(AktuellerSpielerPunkte.text) + 25
