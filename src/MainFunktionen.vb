@@ -1,11 +1,11 @@
 Module MainFunktionen
-    Public Ab1 As Integer = 10
+    Public AktuellerAbstand As Integer = 10
     Public I1 As Integer
     Public I2 As Integer
     Public I3 As Integer
     Public I4 As Integer
-    Public K1 As String
-    Public K2 As String
+    Public GetrunkeneKurze As String
+    Public GetrunkeneBiere As String
     Public Grundlage As Integer
     Public Wuerfelsound As Integer = 1
 
@@ -223,9 +223,10 @@ Module MainFunktionen
                 If frm_Main.AktuellerSpielerItem1.tag = 6 Or frm_Main.AktuellerSpielerItem2.tag = 6 Then frm_Main.Kronenbesitz = True 'Besitz einer Krone festlegen
         End Select
         ' CInt throws if the label text is not numeric, so these labels must always hold a number.
-        K1 = CInt(frm_Main.AktuellerSpielerKurze.text)
-        K2 = CInt(frm_Main.AktuellerSpielerbiere.text)
-        ' Runs only after all current player fields and K1/K2 are assigned.
+        GetrunkeneKurze = CInt(frm_Main.AktuellerSpielerKurze.text)
+        GetrunkeneBiere = CInt(frm_Main.AktuellerSpielerbiere.text)
+        ' Runs only after all current player fields, GetrunkeneKurze and GetrunkeneBiere are
+        ' assigned.
         Fairness()
         frm_Main.Pfeilanimation()
     End Sub

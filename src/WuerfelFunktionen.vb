@@ -62,7 +62,7 @@ Module WuerfelFunktionen
         ' applicable rerolls with chance (2/3)^(n+1). With the score above 300 / Faktor and
         ' Grundlage of 20 or more, four rerolls leave 2 to 5 about 13 % of the time instead of 67
         ' %, before the 3-and-4 rerolls.
-        Grundlage = (K1 * 2) + K2 'höchstmögliche Wahrscheinlichkeit beim Tippen und Fünfen durch Multiplikation
+        Grundlage = (GetrunkeneKurze * 2) + GetrunkeneBiere 'höchstmögliche Wahrscheinlichkeit beim Tippen und Fünfen durch Multiplikation
         ' The thresholds rise, so a higher score passes more of these checks.
         ' AktuellerSpielerPunkte must hold a number, or Int fails on the text.
         If ((Int(frm_Main.AktuellerSpielerPunkte.text) >= (100 / frm_Main.Faktor) And (frm_Main.WurfZahl = 2 Or frm_Main.WurfZahl = 3 Or frm_Main.WurfZahl = 4 Or frm_Main.WurfZahl = 5))) Then

@@ -3,7 +3,7 @@ Public Class frm_Hinweis2
     ''' <summary>
     ''' Runs on every close, so the dice area and arrow animation always resume.
     ''' </summary>
-    Private Sub frm_Hinweis1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub frm_Hinweis2_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         frm_Main.WuerfelBox.Visible = True
         Me.Tag = 0
         Call frm_Main.Pfeilanimation()

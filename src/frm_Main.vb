@@ -38,7 +38,7 @@ Public Class frm_Main
     Public BelohnterItem1
     Public BelohnterItem2
     Public BelohnterName
-    Public Belohnung200 As Boolean = False
+    Public Belohnung150 As Boolean = False
     Public Belohnung300 As Boolean = False
     ''' <summary>
     ''' Score thresholds for the two jokers, checked every 1000 ms by Belohnung_Tick.
@@ -390,18 +390,19 @@ Public Class frm_Main
                 PfeilanimationEnde()
                 frm_Hinweis2.Show()
             ElseIf Key = Keys.F11 Then
-                ' Steps down by 10 while Ab1 is at least 5, so from 5 it reaches -5 and goes no
-                ' lower.
-                If Ab1 >= 5 Then
-                    Ab1 = Ab1 - 10
-                    Ausrichtung(Ab1)
+                ' Steps down by 10 while AktuellerAbstand is at least 5, so from 5 it reaches -5 and
+                ' goes no lower.
+                If AktuellerAbstand >= 5 Then
+                    AktuellerAbstand = AktuellerAbstand - 10
+                    Ausrichtung(AktuellerAbstand)
                 End If
 
             ElseIf Key = Keys.F12 Then
-                ' Steps up by 10 while Ab1 is at most 100, so the largest reachable value is 110.
-                If Ab1 <= 100 Then
-                    Ab1 = Ab1 + 10
-                    Ausrichtung(Ab1)
+                ' Steps up by 10 while AktuellerAbstand is at most 100, so the largest reachable
+                ' value is 110.
+                If AktuellerAbstand <= 100 Then
+                    AktuellerAbstand = AktuellerAbstand + 10
+                    Ausrichtung(AktuellerAbstand)
                 End If
             ElseIf Key = Keys.I Then
                 ' Tag = 1 makes Aktualisierer1000 keep focusing the help window.
@@ -731,38 +732,38 @@ Public Class frm_Main
 
     Private Sub Belohnung_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Belohnung.Tick
         ' Each milestone is given out once per game, to the first player in order 1 to 4 found at
-        ' or above it on a tick. Belohnung200 guards BelohnungsPunkte1 (150) and Belohnung300
+        ' or above it on a tick. Belohnung150 guards BelohnungsPunkte1 (150) and Belohnung300
         ' guards BelohnungsPunkte2 (300). If one tick crosses both, BelohnungErhalten runs twice
         ' and the second notice overwrites the first.
-        If Int(Player1Punkte.Text) >= BelohnungsPunkte1 And Belohnung200 = False Then
+        If Int(Player1Punkte.Text) >= BelohnungsPunkte1 And Belohnung150 = False Then
             ' These hold references to the player's own controls, so BelohnungErhalten writes that
             ' player's item tags directly.
             BelohnterName = Player1Name
             BelohnterItem1 = Player1Item1
             BelohnterItem2 = Player1Item2
-            Belohnung200 = True
+            Belohnung150 = True
             BelohnungErhalten()
 
         End If
-        If Int(Player2Punkte.Text) >= BelohnungsPunkte1 And Belohnung200 = False Then
+        If Int(Player2Punkte.Text) >= BelohnungsPunkte1 And Belohnung150 = False Then
             BelohnterName = Player2Name
             BelohnterItem1 = Player2Item1
             BelohnterItem2 = Player2Item2
-            Belohnung200 = True
+            Belohnung150 = True
             BelohnungErhalten()
         End If
-        If Int(Player3Punkte.Text) >= BelohnungsPunkte1 And Belohnung200 = False Then
+        If Int(Player3Punkte.Text) >= BelohnungsPunkte1 And Belohnung150 = False Then
             BelohnterName = Player3Name
             BelohnterItem1 = Player3Item1
             BelohnterItem2 = Player3Item2
-            Belohnung200 = True
+            Belohnung150 = True
             BelohnungErhalten()
         End If
-        If Int(Player4Punkte.Text) >= BelohnungsPunkte1 And Belohnung200 = False Then
+        If Int(Player4Punkte.Text) >= BelohnungsPunkte1 And Belohnung150 = False Then
             BelohnterName = Player4Name
             BelohnterItem1 = Player4Item1
             BelohnterItem2 = Player4Item2
-            Belohnung200 = True
+            Belohnung150 = True
             BelohnungErhalten()
         End If
 

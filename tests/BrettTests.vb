@@ -118,7 +118,7 @@ Public Class BrettTests
         Brett.Player1Punkte.Text = "300"
         Tick(Brett.Belohnung)
         Assert.Equal(8, CInt(Brett.Player1Item2.Tag))
-        Assert.True(Brett.Belohnung200 And Brett.Belohnung300)
+        Assert.True(Brett.Belohnung150 And Brett.Belohnung300)
     End Sub
 
     <Fact>

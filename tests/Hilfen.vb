@@ -32,7 +32,7 @@ Friend Module Hilfen
             .frm_Trinkauswahl = Nothing
             .intro = Nothing
         End With
-        MainFunktionen.Ab1 = 10
+        MainFunktionen.AktuellerAbstand = 10
         MainFunktionen.I1 = 0
         MainFunktionen.I2 = 0
         MainFunktionen.I3 = 0
