@@ -22,7 +22,7 @@ Public Class ErgebnisNaechster
 
     Private Sub ErgebnisNaechster_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         Select Case e.KeyValue
-            Case 32
+            Case Keys.Space
                 ' Space steps through these in turn: widen, start, stop, close.
                 If Me.Width <= 625 And bierjanein = True And Zeitmessung.Enabled = False Then
                     Erweitern.Enabled = True
@@ -39,7 +39,7 @@ Public Class ErgebnisNaechster
                 ElseIf Zeitmessung.Enabled = False And Zeit.Text <> "0.00" Then
                     Me.Close()
                 End If
-            Case 13
+            Case Keys.Enter
                 Me.Close()
         End Select
     End Sub

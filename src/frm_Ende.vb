@@ -1,9 +1,7 @@
 Public Class frm_Ende
     Private Sub frm_Ende_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        Dim Key As Integer = e.KeyValue
-        ' Key code 27 is Escape. End stops the whole program at once, so no form closing events
-        ' run.
-        If Key = 27 Then End
+        ' End stops the whole program at once, so no form closing events run.
+        If e.KeyValue = Keys.Escape Then End
     End Sub
 
     Private Sub frm_Ende_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

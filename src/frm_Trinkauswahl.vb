@@ -49,9 +49,9 @@ Public Class frm_Trinkauswahl
         If Auswahl.Visible = False Then
             Me.Close()
         ElseIf Strafe = False Then
-            ' KeyValue 65 to 68 are the A to D keys, with or without Shift.
+            ' KeyValue is the same for the A to D keys with or without Shift.
             Select Case e.KeyValue
-                Case 65 'A
+                Case Keys.A
                     If frm_Main.Player1Schild.Visible = False Then
                         Aktionstext.Text = Spieler1.Text & " muss " & Getränk & " trinken! (+10 Punkte)"
                         Auswahl.Visible = False
@@ -79,7 +79,7 @@ Public Class frm_Trinkauswahl
                         frm_Main.Player1Punkte.Text = frm_Main.Player1Punkte.Text + 5
                         Aktionstext2.Text = "(beliebige Taste zum fortfahren)"
                     End If
-                Case 66 'B
+                Case Keys.B
                     If frm_Main.Player2Schild.Visible = False Then
                         Aktionstext.Text = Spieler2.Text & " muss " & Getränk & " trinken! (+10 Punkte)"
                         Auswahl.Visible = False
@@ -101,7 +101,7 @@ Public Class frm_Trinkauswahl
                         frm_Main.Player2Punkte.Text = frm_Main.Player2Punkte.Text + 5
                         Aktionstext2.Text = "(beliebige Taste zum fortfahren)"
                     End If
-                Case 67 'C
+                Case Keys.C
                     ' C only counts with three or more players, and D only with four. Otherwise
                     ' the key does nothing, matching the rows hidden in Load.
                     If frm_Main.SpielerAnzahl > 2 Then
@@ -127,7 +127,7 @@ Public Class frm_Trinkauswahl
                             Aktionstext2.Text = "(beliebige Taste zum fortfahren)"
                         End If
                     End If
-                Case 68 'D
+                Case Keys.D
                     If frm_Main.SpielerAnzahl > 3 Then
                         If frm_Main.Player4Schild.Visible = False Then
                             Aktionstext.Text = Spieler4.Text & " muss " & Getränk & " trinken! (+10 Punkte)"
@@ -158,7 +158,7 @@ Public Class frm_Trinkauswahl
             ' In a penalty round there are no points and no shield check. The beer is counted on
             ' frm_Ende, not on the main form.
             Select Case e.KeyValue
-                Case 65 'A
+                Case Keys.A
                     Aktionstext.Text = Spieler1.Text & " muss ein Bier trinken!"
                     Auswahl.Visible = False
                     frm_Main.Abspielen("bier1.wav")
@@ -167,14 +167,14 @@ Public Class frm_Trinkauswahl
                     frm_Ende.P1B.Text = Int(frm_Ende.P1B.Text) + 1
                     Aktionstext2.Text = "(beliebige Taste zum fortfahren)"
 
-                Case 66 'B
+                Case Keys.B
                     Aktionstext.Text = Spieler2.Text & " muss ein Bier trinken!"
                     Auswahl.Visible = False
                     frm_Main.Abspielen("bier1.wav")
                     frm_Ende.P2B.Text = Int(frm_Ende.P2B.Text) + 1
                     Aktionstext2.Text = "(beliebige Taste zum fortfahren)"
 
-                Case 67 'C
+                Case Keys.C
                     If frm_Main.SpielerAnzahl > 2 Then
                         Aktionstext.Text = Spieler3.Text & " muss ein Bier trinken!"
                         Auswahl.Visible = False
@@ -182,7 +182,7 @@ Public Class frm_Trinkauswahl
                         frm_Ende.P3B.Text = Int(frm_Ende.P3B.Text) + 1
                         Aktionstext2.Text = "(beliebige Taste zum fortfahren)"
                     End If
-                Case 68 'D
+                Case Keys.D
                     If frm_Main.SpielerAnzahl > 3 Then
                         Aktionstext.Text = Spieler4.Text & " muss ein Bier trinken!"
                         Auswahl.Visible = False
