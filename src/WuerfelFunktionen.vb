@@ -474,7 +474,7 @@ Module WuerfelFunktionen
         ' t is 1 to 130. Out of 130, the weights are item 1 = 20, 2 = 25, 3 = 15, 4 = 20, 5 = 20,
         ' 7 = 20 and 8 = 10. Code 6 never comes out here because KroneErhalten uses it for the
         ' crown. There is no Randomize here, so Rnd continues from the last seeding.
-        Dim t As Integer = Int(Rnd() * CInt(130)) + 1
+        Dim t As Integer = Int(Rnd() * 130) + 1
 
 
         Select Case t

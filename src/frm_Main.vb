@@ -533,13 +533,11 @@ Public Class frm_Main
         If frm_Hinweis2.Tag = 0 Then
             Select Case Ton
                 Case 1
-                    Dim Test As Integer
                     ' CInt rounds halves to even, so Rnd() * 2 + 1 gives 1, 2 or 3, and only 1
                     ' selects bier1.wav. Rnd 0.2 gives 1.4 and so 1, Rnd 0.5 gives 2.0 and so 2,
                     ' and Rnd 0.9 gives 2.8 and so 3. bier1.wav therefore plays on about a quarter
                     ' of results.
-                    Test = CInt(Rnd() * 2 + 1)
-                    If Test = 1 Then
+                    If CInt(Rnd() * 2 + 1) = 1 Then
                         Abspielen("bier1.wav")
                     Else
                         Abspielen("bier2.wav")
@@ -640,7 +638,7 @@ Public Class frm_Main
     Private Function CreateStream(ByVal resFilename As String) As Byte()
         Try
             Dim Daten() As Byte
-            Dim AssemblyName As String = System.Reflection.Assembly.GetExecutingAssembly().GetName().Name.ToString()
+            Dim AssemblyName As String = System.Reflection.Assembly.GetExecutingAssembly().GetName().Name
             Dim Datenstrom As System.IO.Stream
             If AssemblyName <> "" Then
                 ' The lookup name is the assembly name, a dot, then the file name. A resource
@@ -650,7 +648,7 @@ Public Class frm_Main
                     ' ReDim takes the upper bound, so the array holds Length + 1 bytes and the
                     ' last one stays zero.
                     ReDim Daten(CInt(Datenstrom.Length))
-                    Datenstrom.Read(Daten, 0, Int(CInt(Datenstrom.Length)))
+                    Datenstrom.Read(Daten, 0, CInt(Datenstrom.Length))
                     Datenstrom.Close()
                     Return Daten
                 End If
